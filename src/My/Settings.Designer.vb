@@ -47,12 +47,12 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
-        Public Property LanrinorBio() As Boolean
+        Public Property DaimonBio() As Boolean
             Get
-                Return CType(Me("LanrinorBio"),Boolean)
+                Return CType(Me("DaimonBio"),Boolean)
             End Get
             Set
-                Me("LanrinorBio") = value
+                Me("DaimonBio") = value
             End Set
         End Property
         
@@ -95,24 +95,24 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
-        Public Property GarnovelQuestLog() As Boolean
+        Public Property FirefernQuestLog() As Boolean
             Get
-                Return CType(Me("GarnovelQuestLog"),Boolean)
+                Return CType(Me("FirefernQuestLog"),Boolean)
             End Get
             Set
-                Me("GarnovelQuestLog") = value
+                Me("FirefernQuestLog") = value
             End Set
         End Property
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
-        Public Property garnovelvendor() As Boolean
+        Public Property firefernvendor() As Boolean
             Get
-                Return CType(Me("garnovelvendor"),Boolean)
+                Return CType(Me("firefernvendor"),Boolean)
             End Get
             Set
-                Me("garnovelvendor") = value
+                Me("firefernvendor") = value
             End Set
         End Property
         

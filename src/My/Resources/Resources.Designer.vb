@@ -49,9 +49,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property MimedexBag() As System.Drawing.Bitmap
+        Friend ReadOnly Property AmaliseBag() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("MimedexBag", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("AmaliseBag", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -59,9 +59,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property Mimedexcraft() As System.Drawing.Bitmap
+        Friend ReadOnly Property Amalisecraft() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("Mimedexcraft", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Amalisecraft", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -129,9 +129,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property LanrinorUIUniMOM() As System.Drawing.Bitmap
+        Friend ReadOnly Property DaimonUIUniMOM() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("LanrinorUIUniMOM", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DaimonUIUniMOM", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -139,9 +139,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property LanrinorUIUniSOM() As System.Drawing.Bitmap
+        Friend ReadOnly Property DaimonUIUniSOM() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("LanrinorUIUniSOM", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("DaimonUIUniSOM", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -239,9 +239,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property Velraniachampp() As System.Drawing.Bitmap
+        Friend ReadOnly Property Enfieldchampp() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("Velraniachampp", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Enfieldchampp", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -249,9 +249,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property Velraniachampv() As System.Drawing.Bitmap
+        Friend ReadOnly Property Enfieldchampv() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("Velraniachampv", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("Enfieldchampv", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
@@ -269,9 +269,9 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property garnovelscraft() As System.Drawing.Bitmap
+        Friend ReadOnly Property firefernscraft() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("garnovelscraft", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("firefernscraft", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
