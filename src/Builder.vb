@@ -554,6 +554,15 @@ Public Class Builder
         End If
     End Sub
 
+    Private Sub Builder_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono raises no TextChanged when a DropDownList item is picked, and saves a setting that
+        ' still holds its default as an empty value, so every bound choice is written to
+        ' My.MySettings here, before the application saves them at shutdown.
+        For Each choice As System.Windows.Forms.Binding In BindingContext(My.MySettings.Default).Bindings
+            choice.WriteValue()
+        Next
+    End Sub
+
     Private Sub About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles About.Click
         ' ShowDialog blocks the builder until the About form closes.
         Dim NewForm As New About
