@@ -4,10 +4,6 @@ Imports Xunit
 ''' <summary>The rules and error paths that "Make my UI!" rests on.</summary>
 Public Class BuildRuleTests
 
-    Private Shared Function Nulls(ByVal count As Integer) As String
-        Return String.Concat(Enumerable.Repeat("[Null.xml]", count))
-    End Function
-
     <Fact>
     Sub MissingPart_IsSkippedAndTheBuildGoesOn()
         OnUiThread(Sub()

@@ -34,10 +34,9 @@ Public Class JobTests
                            form.Dressing.SelectedItem = "BDRX"
                            form.BDRXRes.SelectedItem = "1024x768"
                            form.Skirmish.Checked = True
-                           Dim none = "[Null.xml]"
                            Assert.Equal("[open.xml][toolbars\SmallBar1280.xml][Vitals\ThinPlayerVitals.xml]" &
-                                        String.Concat(Enumerable.Repeat(none, 7)) & "[Dressup\bdrx1024x768.xml]" &
-                                        String.Concat(Enumerable.Repeat(none, 7)) & "[Skirmish\WorldJoin.xml][end.xml]",
+                                        Nulls(7) & "[Dressup\bdrx1024x768.xml]" &
+                                        Nulls(7) & "[Skirmish\WorldJoin.xml][end.xml]",
                                         MakeMyUi(form))
                        End Using
                    End Sub)

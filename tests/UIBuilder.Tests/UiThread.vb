@@ -71,6 +71,11 @@ Friend Module UiThread
         Next
     End Sub
 
+    ''' <summary>What count sections with no part join: Null.xml, count times.</summary>
+    Function Nulls(ByVal count As Integer) As String
+        Return String.Concat(Enumerable.Repeat("[Null.xml]", count))
+    End Function
+
     ''' <summary>Sets every section of the form to a choice that has no part: Default or unchecked.</summary>
     Sub ChooseNothing(ByVal form As Builder)
         For Each combo In {form.ToolBar, form.PlayerVit, form.OppVit, form.Mail, form.Craft, form.Minimap, form.Bags, form.Dressing}
