@@ -15,8 +15,13 @@ Public Class Builder
         skinFile = "SkinDefinition.xml"
         ' Append is False, so this replaces the output of any earlier run. It must come before
         ' every text_combine call, since they all target the same skinFile. If open.xml or the
-        ' folder is missing, ReadAllText throws and nothing is built.
-        My.Computer.FileSystem.WriteAllText(folder & skinFile, File.ReadAllText(folder & "open.xml"), False)
+        ' folder is missing, nothing is built and the error is shown.
+        Try
+            My.Computer.FileSystem.WriteAllText(folder & skinFile, File.ReadAllText(folder & "open.xml"), False)
+        Catch ex As IOException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         'Toolbar Resources
         partFile = "Null.xml"

@@ -50,13 +50,13 @@ Public Class BuildRuleTests
     End Sub
 
     <Fact>
-    Sub WithoutOpenXml_TheClickThrowsAndNothingIsBuilt()
+    Sub WithoutOpenXml_TheClickSaysSoAndNothingIsBuilt()
         OnUiThread(Sub()
                        LaySkinFolder()
                        File.Delete(Path.Combine(SkinFolder, "open.xml"))
                        Using form As New Builder
                            form.Show()
-                           Assert.ThrowsAny(Of IOException)(Sub() form.Button1.PerformClick())
+                           Assert.Contains("open.xml", ClickMakeMyUi(form))
                        End Using
                        Assert.False(File.Exists(Path.Combine(SkinFolder, "SkinDefinition.xml")))
                    End Sub)

@@ -1,7 +1,9 @@
 Imports System.Collections.Concurrent
 Imports System.IO
+Imports System.Reflection
 Imports System.Threading
 Imports System.Windows.Forms
+Imports Xunit
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -86,10 +88,23 @@ Friend Module UiThread
         Next
     End Sub
 
-    ''' <summary>Clicks "Make my UI!", closes the Done! box it shows, and returns SkinDefinition.xml.</summary>
-    Function MakeMyUi(ByVal form As Builder) As String
-        WhenOpen(Function(f) f.Modal, Sub(box) box.Close())
+    ''' <summary>
+    ''' Clicks "Make my UI!", closes the message box it shows and returns the box's text, which
+    ''' Mono's MessageBox form keeps in its field msgbox_text.
+    ''' </summary>
+    Function ClickMakeMyUi(ByVal form As Builder) As String
+        Dim told As String = Nothing
+        WhenOpen(Function(f) f.Modal, Sub(box)
+                                          told = CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
+                                          box.Close()
+                                      End Sub)
         form.Button1.PerformClick()
+        Return told
+    End Function
+
+    ''' <summary>Clicks "Make my UI!", checks that it said Done!, and returns SkinDefinition.xml.</summary>
+    Function MakeMyUi(ByVal form As Builder) As String
+        Assert.Equal("Done!", ClickMakeMyUi(form))
         Return File.ReadAllText(Path.Combine(SkinFolder, "SkinDefinition.xml"))
     End Function
 
