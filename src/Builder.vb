@@ -9,6 +9,8 @@ Public Class Builder
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim skinFile As String
         Dim partFile As String
+        ' Every part that text_combine could not join, one per line, for the closing message.
+        Dim notJoined As String = ""
         ' Keeps the trailing backslash because every path below is folder & name with no
         ' separator. Part names such as "toolbars\SmallBar800.xml" are relative to this folder.
         Dim folder As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\The Lord of the Rings Online\ui\skins\MyUi\"
@@ -211,7 +213,7 @@ Public Class Builder
                 partFile = "toolbars\Toolbar32560.xml"
             End If
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Vitals
         partFile = "Null.xml"
@@ -232,7 +234,7 @@ Public Class Builder
         ElseIf PlayerVit.Text = "Ultra Mini Vitals" Then
             partFile = "Vitals\UltraMiniVitals.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         ' This reset matters. Without it, an unmatched OppVit would leave partFile holding the
         ' player vitals file and join it a second time. Every section starts from Null.xml for the
@@ -251,7 +253,7 @@ Public Class Builder
         ElseIf OppVit.Text = "DaimonUI Mini SOM" Then
             partFile = "Vitals\dmnuiminioppsom.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Mail
         partFile = "Null.xml"
@@ -261,7 +263,7 @@ Public Class Builder
         ElseIf Mail.Text = "Firefern" Then
             partFile = "Mail\firefernmail.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Graphics
         partFile = "Null.xml"
@@ -270,13 +272,13 @@ Public Class Builder
         If Box.Checked Then
             partFile = "Graphics\Box.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         partFile = "Null.xml"
         If Scrollbar.Checked Then
             partFile = "Graphics\Scrollbar.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Crafting
         partFile = "Null.xml"
@@ -291,7 +293,7 @@ Public Class Builder
         ElseIf Craft.Text = "Amalises" Then
             partFile = "Crafting\AmaliseCraft.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Minimap
         partFile = "Null.xml"
@@ -302,7 +304,7 @@ Public Class Builder
         ElseIf Minimap.Text = "DaimonUI" Then
             partFile = "Minimap\dmnui_minimap.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Bags
         partFile = "Null.xml"
@@ -315,7 +317,7 @@ Public Class Builder
         ElseIf Bags.Text = "Amalise" Then
             partFile = "Bags\AmaliseBag.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Dressing room
         partFile = "Null.xml"
@@ -359,68 +361,72 @@ Public Class Builder
         ElseIf Dressing.Text = "Fireferns" Then
             partFile = "Dressup\fireferndress.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Auction House
         partFile = "Null.xml"
         If largeauction.Checked Then
             partFile = "Auction\largeauction.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Bio Panel
         partFile = "Null.xml"
         If DaimonBio.Checked Then
             partFile = "dmnBioPanel\Bio.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Large Item Advancement
         partFile = "Null.xml"
         If itemAdvancement.Checked Then
             partFile = "IA\LargeIA.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Stable Background
         partFile = "Null.xml"
         If BlackStable.Checked Then
             partFile = "Stablemaster\BlackStablemaster.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Long Questlog
         partFile = "Null.xml"
         If FirefernQuestLog.Checked Then
             partFile = "Quest\firefernquest.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Long Vend
         partFile = "Null.xml"
         If firefernvendor.Checked Then
             partFile = "Vendor\firefernvendor.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Extended Barter
         partFile = "Null.xml"
         If ExtendedBarter.Checked Then
             partFile = "Barter\QuavovelBarter.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         'Skirmish
         partFile = "Null.xml"
         If Skirmish.Checked Then
             partFile = "Skirmish\WorldJoin.xml"
         End If
-        text_combine(folder & partFile, folder & skinFile)
+        If Not text_combine(folder & partFile, folder & skinFile) Then notJoined &= vbCrLf & partFile
 
         ' end.xml must be the last part joined, so any new section goes above this line.
-        text_combine(folder & "end.xml", folder & skinFile)
+        If Not text_combine(folder & "end.xml", folder & skinFile) Then notJoined &= vbCrLf & "end.xml"
 
-        MsgBox("Done!")
+        If notJoined = "" Then
+            MsgBox("Done!")
+        Else
+            MsgBox("Done, but these parts could not be joined:" & notJoined, MsgBoxStyle.Exclamation)
+        End If
     End Sub
     ''' <summary>
     ''' Redraws both previews from the current check states. Either check box's handler calls it, so

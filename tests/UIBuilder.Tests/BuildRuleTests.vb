@@ -16,7 +16,8 @@ Public Class BuildRuleTests
                            ChooseNothing(form)
                            form.ToolBar.SelectedItem = "Small Bar"
                            form.Resolution.SelectedItem = "1280x720"
-                           Assert.Equal("[open.xml]" & Nulls(17) & "[end.xml]", MakeMyUi(form))
+                           Assert.Equal("Done, but these parts could not be joined:" & vbCrLf & "toolbars\SmallBar1280.xml", ClickMakeMyUi(form))
+                           Assert.Equal("[open.xml]" & Nulls(17) & "[end.xml]", File.ReadAllText(Path.Combine(SkinFolder, "SkinDefinition.xml")))
                        End Using
                    End Sub)
     End Sub
