@@ -553,7 +553,7 @@ Public Class Builder
     ''' Minimap "Default" and any unmatched text fall to DefaultMap, matching the Null.xml choice in
     ''' Button1_Click.
     ''' </summary>
-    Private Sub Minimap_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Minimap.SelectedIndexChanged
+    Private Sub Minimap_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Minimap.SelectedIndexChanged
         If Minimap.Text = "Modified1" Then
             MiniMapImageBox.Image = My.Resources.MiniMap
         ElseIf Minimap.Text = "Modified2" Then
